@@ -1,0 +1,2 @@
+Public Class What_is_juni2
+End Class

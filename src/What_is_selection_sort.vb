@@ -1,0 +1,2 @@
+Public Class What_is_selection_sort
+End Class

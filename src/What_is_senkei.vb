@@ -1,0 +1,2 @@
+Public Class What_is_senkei
+End Class
