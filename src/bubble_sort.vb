@@ -347,7 +347,7 @@ Public Class bubble_sort
         kake = 10
         flow(0).Image = My.Resources.はじめ1
         flow(1).Image = My.Resources.準備1_1
-        flow(2).Image = My.Resources.初期値1_1
+        flow(2).Image = My.Resources.バブルループ1_1
         flow(3).Image = My.Resources.バブルループ２_1
         flow(4).Image = My.Resources.バブル分岐1
         flow(5).Image = My.Resources.バブル処理1_1
@@ -1081,8 +1081,8 @@ Public Class bubble_sort
                 Call ch34()
                 RetuSu1.Text = 2
                 RetuSu2.Text = 3
-                Yoso1.Text = 3
-                Yoso2.Text = 4
+                Yoso1.Text = 4
+                Yoso2.Text = 3
                 Waku1.BackColor = Color.Lime
                 Call Yes()
                 iro1 = 113

@@ -562,8 +562,8 @@ Syuryo:
                 Yoso6.Text = Hten(Xx)
                 Wait(500)
                 RetuSu4.Text = Min
-                Yoso5.Text = Hten(Min)
                 Hten(Min) = Hten(Xx)
+                Yoso5.Text = Hten(Min)
                 Ten(Min + Ytencell).Text = Hten(Min)
                 count += 1
             Case 12
