@@ -525,9 +525,9 @@ Public Class nibun
     End Sub
 
     Private Sub c()
+        syoki()
         flow(0).Image = My.Resources.Resources.はじめ2
 
-        syoki()
         Call Wait(500)
 
         flow(0).Image = My.Resources.Resources.はじめ1
@@ -593,10 +593,10 @@ Public Class nibun
             flow(5).Image = My.Resources.Resources.二分分岐2
 
             Ret1(1).Text = HRetu(M)
-            dain1(1).Text = ">"
+            dain1(1).Text = "<"
             Tsu1(1).Text = Su
 
-            If HRetu(M) > Su Then
+            If HRetu(M) < Su Then
                 YN1(1).Text = "Yes"
                 YN1(1).BackColor = Color.Lime
             Else
@@ -606,7 +606,7 @@ Public Class nibun
 
             Call Wait(500)
 #Region "分岐c1…数が小さいと"
-            '今から出す数が次出す数より大きかったら
+            '今から出す数が次出す数より小さかったら
 #Region "クリア済………………左側棒線"
             ' Clear (Button4) can set flg while Wait is pumping messages. Checking here skips the
             ' branch step and jumps to PUTA, which resets the display and re-enables the buttons.
@@ -615,7 +615,7 @@ Public Class nibun
                 'プログラムから抜ける
             End If
 #End Region
-            If HRetu(M) > Su Then
+            If HRetu(M) < Su Then
                 flow(5).Image = My.Resources.Resources.二分分岐1
                 flow(6).Image = My.Resources.Resources.二分処理4_2
 
@@ -628,7 +628,7 @@ Public Class nibun
                 flow(6).Image = My.Resources.Resources.二分処理4_1
             Else
 #Region "分岐c1…数が大きいと"
-                '今から出す数が次出す数より小さかったら
+                '今から出す数が次出す数より大きかったら
                 flow(5).Image = My.Resources.Resources.二分分岐1
                 flow(10).Image = My.Resources.Resources.二分処理5_2
 
@@ -730,6 +730,7 @@ PUTA:
                 ' Must run before any state writes Kacell1(Yy). It sets Yy to 1, and Yy starts at
                 ' 0, which is the caption row. Su is read only here, so edits to the text box in
                 ' the middle of stepping are not seen until the next reset.
+                Button1.Enabled = False
                 Call syoki()
                 count = count + 1
             Case 1
@@ -797,12 +798,12 @@ PUTA:
                 flow(5).Image = My.Resources.Resources.二分分岐2
 
                 Ret1(1).Text = HRetu(M)
-                dain1(1).Text = ">"
+                dain1(1).Text = "<"
                 Tsu1(1).Text = Su
 
                 ' Yes goes to 7 (flow(6), Ka = M + 1) and No goes to 8 (flow(10), Jo = M - 1).
                 ' Both then join at 9.
-                If HRetu(M) > Su Then
+                If HRetu(M) < Su Then
                     YN1(1).Text = "Yes"
                     YN1(1).BackColor = Color.Lime
                     count = 7
@@ -860,6 +861,7 @@ PUTA:
             Case 13
                 flow(9).Image = My.Resources.Resources.おわり1
                 count = 0
+                Button1.Enabled = True
         End Select
     End Sub
 
@@ -883,8 +885,7 @@ PUTA:
         Button1.Enabled = False
         Button2.Enabled = False
 
-        ' Su here still holds the value read by the last syoki. c() rereads the text box through
-        ' syoki right after this.
+        Su = Val(TextSu.Text)
         MsgBox("二分探索で" & Su & "を探す")
 
         c() 'コードを呼び出す
