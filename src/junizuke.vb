@@ -215,8 +215,7 @@ Public Class junizuke
     Dim Yazi As PictureBox
 
     ''' <summary>
-    ''' x is shared by Tensyoki and Junsyoki. Only Button2_Click sets it back to 0; finishing at
-    ''' step 79 does not.
+    ''' x is shared by Tensyoki and Junsyoki. Button2_Click and the last step, 79, set it back to 0.
     ''' </summary>
     Dim x As Integer
     Dim y As Integer
@@ -403,9 +402,6 @@ Public Class junizuke
                 Junsyoki()
 
 
-            ' The compared values and indexes in these steps are literals, not read from Ten. They
-            ' match Ten only while Home.JuniRen holds 2, 4, 5, 3, 1 in that order, and the Jun
-            ' cells written after each branch follow from those literals.
             Case 22
                 ch67()
                 Ten(0).BackColor = Color.Yellow
@@ -415,8 +411,8 @@ Public Class junizuke
                 YN.Text = "Yes"
                 RetuSu1.Text = 0
                 RetuSu2.Text = 1
-                Yoso1.Text = 2
-                Yoso2.Text = 4
+                Yoso1.Text = 20
+                Yoso2.Text = 40
             Case 23
                 ch78()
                 Jun(6).Text = 2
@@ -439,8 +435,8 @@ Public Class junizuke
                 YN.Text = "Yes"
                 RetuSu1.Text = 0
                 RetuSu2.Text = 2
-                Yoso1.Text = 2
-                Yoso2.Text = 5
+                Yoso1.Text = 20
+                Yoso2.Text = 50
 
             Case 27
                 ch78()
@@ -464,8 +460,8 @@ Public Class junizuke
                 YN.Text = "Yes"
                 RetuSu1.Text = 0
                 RetuSu2.Text = 3
-                Yoso1.Text = 2
-                Yoso2.Text = 3
+                Yoso1.Text = 20
+                Yoso2.Text = 30
 
             Case 31
                 ch78()
@@ -491,8 +487,8 @@ Public Class junizuke
                 YN.Text = "No"
                 RetuSu1.Text = 0
                 RetuSu2.Text = 4
-                Yoso1.Text = 2
-                Yoso2.Text = 1
+                Yoso1.Text = 20
+                Yoso2.Text = 10
 
             Case 35
                 ch712()
@@ -531,8 +527,8 @@ Public Class junizuke
                 YN.Text = "Yes"
                 RetuSu1.Text = 1
                 RetuSu2.Text = 2
-                Yoso1.Text = 4
-                Yoso2.Text = 5
+                Yoso1.Text = 40
+                Yoso2.Text = 50
 
 
             Case 43
@@ -553,13 +549,13 @@ Public Class junizuke
                 ch67()
                 Ten(1).BackColor = Color.Yellow
                 Ten(3).BackColor = Color.Yellow
-                Waku1.BackColor = Color.Lime
-                YN.BackColor = Color.Lime
-                YN.Text = "Yes"
+                Waku1.BackColor = Color.Red
+                YN.BackColor = Color.Red
+                YN.Text = "No"
                 RetuSu1.Text = 1
                 RetuSu2.Text = 3
-                Yoso1.Text = 4
-                Yoso2.Text = 5
+                Yoso1.Text = 40
+                Yoso2.Text = 30
 
             Case 47
                 ch712()
@@ -585,8 +581,8 @@ Public Class junizuke
                 YN.Text = "No"
                 RetuSu1.Text = 1
                 RetuSu2.Text = 4
-                Yoso1.Text = 4
-                Yoso2.Text = 1
+                Yoso1.Text = 40
+                Yoso2.Text = 10
 
 
             Case 51
@@ -626,8 +622,8 @@ Public Class junizuke
                 YN.Text = "No"
                 RetuSu1.Text = 2
                 RetuSu2.Text = 3
-                Yoso1.Text = 5
-                Yoso2.Text = 3
+                Yoso1.Text = 50
+                Yoso2.Text = 30
 
 
             Case 59
@@ -651,8 +647,8 @@ Public Class junizuke
                 YN.Text = "No"
                 RetuSu1.Text = 2
                 RetuSu2.Text = 4
-                Yoso1.Text = 5
-                Yoso2.Text = 1
+                Yoso1.Text = 50
+                Yoso2.Text = 10
 
             Case 63
                 ch712()
@@ -690,8 +686,8 @@ Public Class junizuke
                 YN.Text = "No"
                 RetuSu1.Text = 3
                 RetuSu2.Text = 4
-                Yoso1.Text = 3
-                Yoso2.Text = 1
+                Yoso1.Text = 30
+                Yoso2.Text = 10
 
 
             Case 71
@@ -736,6 +732,7 @@ Public Class junizuke
                 Yoso1.Text = ""
                 Yoso2.Text = ""
                 count = 0
+                x = 0
                 Timer1.Enabled = False
 
         End Select

@@ -557,18 +557,17 @@ next2:
                 RetuSu2.Text = ""
                 Yoso1.Text = ""
                 Yoso2.Text = ""
-                syoki()
                 count = 0
                 Button1.Enabled = True
         End Select
 
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' a() returns only after the whole animation or an abort, so these two lines run after
-        ' next2 has already enabled the buttons.
-        a()
+        ' Both stay disabled while a() runs, because Wait lets clicks through; next2 enables them
+        ' again.
         Button1.Enabled = False
         Button3.Enabled = False
+        a()
 
     End Sub
 
