@@ -266,6 +266,7 @@ Public Class insert_sort
         flow(12).Image = My.Resources.おわり1
     End Sub
     Private Sub insert()
+        flg = 0
         ' Each step swaps a shape to its highlighted image, waits, then restores the idle image.
         flow(0).Image = My.Resources.はじめ2
         syoki()

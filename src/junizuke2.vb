@@ -267,6 +267,7 @@ Public Class junizuke2
     End Sub
     'スタートプログラム
     Private Sub a()
+        flg = 0
         Dim work As Integer
         ' Index 0 of Xcell and Ycell holds the "X" and "Y" headers, so the comparison log starts
         ' at 1 and reaches 25 after 5 × 5 comparisons.

@@ -525,6 +525,7 @@ Public Class nibun
     End Sub
 
     Private Sub c()
+        flg = 0
         syoki()
         flow(0).Image = My.Resources.Resources.はじめ2
 

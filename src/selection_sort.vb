@@ -289,6 +289,7 @@ Public Class selection_sort
 
 #End Region
     Private Sub selection()
+        flg = 0
         Yycell = 1
         Ytencell = 0
         flow(0).Image = My.Resources.はじめ2

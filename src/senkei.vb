@@ -323,6 +323,7 @@ Public Class senkei
     ''' Button1 and Button3, and they are only enabled again at Owari.
     ''' </summary>
     Private Sub d()
+        flg = 0
         syoki()
 
         'ここから
@@ -459,6 +460,7 @@ Owari:
                 ' The automatic run stays disabled until state 15 or Clear, so it cannot mix with
                 ' the stepped state.
                 Button1.Enabled = False
+                flg = 0
                 Call syoki()
                 count = count + 1
 
