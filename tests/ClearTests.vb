@@ -34,9 +34,7 @@ Public Class ClearTests
                 End Using
                 Assert.Equal("データなし", noData.Text)
                 linear.Button4.PerformClick()
-                Do
-                    linear.Button3.PerformClick()
-                Loop Until Field(Of Single)(linear, "count") = 0
+                StepToTheEnd(linear, linear.Button3)
                 Assert.Equal("データなし", noData.Text)
 
                 Click(ShowMenu().PictureBox5)

@@ -6,9 +6,7 @@ Public Class RankingTests
         Run(Sub()
                 Click(ShowMenu().PictureBox6)
                 Dim demo = My.MyProject.Forms.junizuke
-                For i = 1 To 79
-                    demo.Button3.PerformClick()
-                Next
+                StepToTheEnd(demo, demo.Button3)
                 Assert.Equal("20,40,50,30,10", Row(Field(Of Label())(demo, "Ten"), 0, 5))
                 Assert.Equal(Ranks, Row(Field(Of Label())(demo, "Jun"), 20, 5))
             End Sub)
@@ -38,9 +36,7 @@ Public Class RankingTests
                 Click(ShowMenu().PictureBox6)
                 Dim demo = My.MyProject.Forms.junizuke
                 Dim ten = Field(Of Label())(demo, "Ten")
-                For i = 1 To 79
-                    demo.Button3.PerformClick()
-                Next
+                StepToTheEnd(demo, demo.Button3)
                 ten(0).Text = ""
                 demo.Button3.PerformClick()
                 demo.Button3.PerformClick()
@@ -53,9 +49,7 @@ Public Class RankingTests
         Run(Sub()
                 Click(ShowMenu().PictureBox7)
                 Dim demo = My.MyProject.Forms.junizuke2
-                Do
-                    demo.Button3.PerformClick()
-                Loop Until Field(Of Integer)(demo, "count") = 0
+                StepToTheEnd(demo, demo.Button3)
                 Assert.Equal("20,40,50,30,10", Row(Field(Of Label())(demo, "Ten"), 0, 5))
                 Assert.Equal(Ranks, Row(Field(Of Label())(demo, "Jun"), 25, 5))
                 Assert.True(demo.Button1.Enabled)

@@ -1,11 +1,4 @@
 Public Class SearchTests
-    ''' <summary>Steps a search demo from its first state until its step counter is back at 0.</summary>
-    Private Shared Sub StepToTheEnd(demo As Form, stepButton As Button)
-        Do
-            stepButton.PerformClick()
-        Loop Until Field(Of Single)(demo, "count") = 0
-    End Sub
-
     <Fact>
     Public Sub LinearSearchFindsAValueAtItsPlace()
         Run(Sub()

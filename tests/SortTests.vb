@@ -52,9 +52,7 @@ Public Class SortTests
         Run(Sub()
                 Click(ShowMenu().PictureBox2)
                 Dim demo = My.MyProject.Forms.selection_sort
-                Do
-                    demo.Button2.PerformClick()
-                Loop Until Field(Of Integer)(demo, "count") = 0
+                StepToTheEnd(demo, demo.Button2)
                 Assert.Equal(Sorted, Row(Field(Of Label())(demo, "Ten"), 90, 10))
                 Assert.True(demo.Button1.Enabled)
             End Sub)
@@ -78,9 +76,7 @@ Public Class SortTests
         Run(Sub()
                 Click(ShowMenu().PictureBox3)
                 Dim demo = My.MyProject.Forms.insert_sort
-                Do
-                    demo.Button2.PerformClick()
-                Loop Until Field(Of Integer)(demo, "count") = 0
+                StepToTheEnd(demo, demo.Button2)
                 Assert.Equal(Sorted, Row(Field(Of Label())(demo, "Ten"), 40, 10))
             End Sub)
     End Sub

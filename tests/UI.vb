@@ -47,6 +47,13 @@ Module UI
         GetType(Control).GetMethod("OnClick", Hidden).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Clicks a demo's step button until its step counter is back at 0, the end.</summary>
+    Sub StepToTheEnd(demo As Form, stepButton As Button)
+        Do
+            stepButton.PerformClick()
+        Loop Until Field(Of Single)(demo, "count") = 0
+    End Sub
+
     ''' <summary>Reads a private field, such as a form's Ten grid.</summary>
     Function Field(Of T)(owner As Object, name As String) As T
         Return CType(owner.GetType().GetField(name, Hidden).GetValue(owner), T)
