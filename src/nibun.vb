@@ -731,8 +731,8 @@ PUTA:
                 ' Must run before any state writes Kacell1(Yy). It sets Yy to 1, and Yy starts at
                 ' 0, which is the caption row. Su is read only here, so edits to the text box in
                 ' the middle of stepping are not seen until the next reset.
-                Button1.Enabled = False
                 Call syoki()
+                Button1.Enabled = False
                 count = count + 1
             Case 1
                 flow(0).Image = My.Resources.Resources.はじめ2
