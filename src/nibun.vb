@@ -357,7 +357,7 @@ Public Class nibun
         NoData.BorderStyle = BorderStyle.FixedSingle
         NoData.TextAlign = ContentAlignment.MiddleCenter
 
-        ' Same two-row layout for the branch test Retu(M) > Su, at y 500.
+        ' Same two-row layout for the branch test Retu(M) < Su, at y 500.
         Ret1 = New Label(1) {}
         Me.SuspendLayout()
         For n = 0 To Ret1.Length - 1 Step +1
@@ -382,7 +382,7 @@ Public Class nibun
         For n = 0 To dain1.Length - 1 Step +1
             dain1(n) = New Label()
             If n = 0 Then
-                dain1(n).Text = ">"
+                dain1(n).Text = "<"
             Else
                 dain1(n).Text = ""
             End If

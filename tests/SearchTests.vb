@@ -20,6 +20,8 @@ Public Class SearchTests
                 demo.TextSu.Text = "2"
                 StepToTheEnd(demo, demo.Button2)
                 Assert.Equal("Retu(1),2", Row(Field(Of Label())(demo, "Ret"), 0, 2))
+                ' The branch's caption row states the test that its value row shows.
+                Assert.Equal("<,<", Row(Field(Of Label())(demo, "dain1"), 0, 2))
             End Sub)
     End Sub
 
