@@ -54,7 +54,7 @@ Public Class ScreenTests
                         e.HasMorePages = True
                         demo.GetType().GetMethod("pd_PrintPage", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(demo, {Nothing, e})
                         Assert.False(e.HasMorePages)
-                        ' The sheet's dark border lies on the margins, its light inside fills them.
+                        ' The sheet's dark border lies on the margins, and its inside stays light.
                         Assert.Equal(Color.White.ToArgb(), page.GetPixel(50, 50).ToArgb())
                         Assert.True(page.GetPixel(101, 500).GetBrightness() < 0.5)
                         Assert.True(page.GetPixel(425, 550).GetBrightness() > 0.9)
