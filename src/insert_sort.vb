@@ -422,7 +422,8 @@ line2:
     ''' <summary>
     ''' Steps through the same flowchart one click at a time. count is the current step: 3 is the
     ''' outer loop test, 5 the comparison, 7 the inner loop test, 10 returns to 7, 13 advances x and
-    ''' returns to 3, 14 to 16 finish, and 16 wraps to 0.
+    ''' returns to 3, 14 to 16 finish, and 16 wraps to 0. Button2 is off while a step waits, because
+    ''' Wait lets a second click through and it would run the next step inside this one.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Select Case count
@@ -464,7 +465,9 @@ line2:
                 RetuSu3.Text = x - 1
                 Yoso4.Text = Hten(x)
                 Tcell(Xx).Text = taihi
+                Button2.Enabled = False
                 Wait(500)
+                Button2.Enabled = True
                 Yoso3.Text = taihi
                 count += 1
             Case 5
@@ -519,7 +522,9 @@ line2:
                 Hten(y) = Hten(y - 1)
                 RetuSu5.Text = y - 2
                 Yoso6.Text = Hten(y - 1)
+                Button2.Enabled = False
                 Wait(500)
+                Button2.Enabled = True
                 Ten(y - 1 + Yy).Text = Hten(y - 1)
                 RetuSu4.Text = y - 1
                 Yoso5.Text = Hten(y)
@@ -551,7 +556,9 @@ line2:
                 Ten(y - 1 + Yy).BackColor = Color.Yellow
                 Ten(y - 1 + Yy).Text = Hten(y)
                 Yoso8.Text = taihi
+                Button2.Enabled = False
                 Wait(500)
+                Button2.Enabled = True
                 RetuSu6.Text = y - 1
                 Yoso7.Text = Hten(y)
                 ' XXx already points one past the last Ycell row written, so Xx lands on that row

@@ -447,7 +447,8 @@ Syuryo:
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' count is the step-mode position. Cases 3 and 5 are the outer and inner loop tests. Case
         ' 8 returns to 5 for the next Yy, and case 13 returns to 3 for the next Xx. Cases 14 to 16
-        ' finish and set count back to 0.
+        ' finish and set count back to 0. Button2 is off while a step waits, because Wait lets a
+        ' second click through and it would run the next step inside this one.
         Select Case count
             Case 0
                 ' Auto-run shares Xx, Yy, Min and Hten with step mode, so Button1 stays off until
@@ -551,7 +552,9 @@ Syuryo:
                 RetuSu3.Text = Min
                 Yoso4.Text = Hten(Min)
                 Tcell(Yycell - 1).Text = Hten(Min)
+                Button2.Enabled = False
                 Wait(500)
+                Button2.Enabled = True
                 Yoso3.Text = Hten(Min)
                 count += 1
             Case 11
@@ -561,7 +564,9 @@ Syuryo:
                 Waku3.BackColor = Color.Yellow
                 RetuSu5.Text = Xx
                 Yoso6.Text = Hten(Xx)
+                Button2.Enabled = False
                 Wait(500)
+                Button2.Enabled = True
                 RetuSu4.Text = Min
                 Hten(Min) = Hten(Xx)
                 Yoso5.Text = Hten(Min)
@@ -575,7 +580,9 @@ Syuryo:
                 Hten(Xx) = Mem
                 Ten(Xx + Ytencell).Text = Hten(Xx)
                 Yoso8.Text = Mem
+                Button2.Enabled = False
                 Wait(500)
+                Button2.Enabled = True
                 RetuSu6.Text = Xx
                 Yoso7.Text = Hten(Xx)
                 count += 1

@@ -80,4 +80,32 @@ Public Class SortTests
                 Assert.Equal(Sorted, Row(Field(Of Label())(demo, "Ten"), 40, 10))
             End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A second click on Step while a step waits must not run a step of its own: it would skip the
+    ''' step after, such as insertion's comparison or selection's move into Ten(Min).
+    ''' </summary>
+    <Fact>
+    Public Sub AStepClickedAgainWhileItWaitsIsIgnored()
+        Run(Sub()
+                Dim forms = My.MyProject.Forms
+                Dim menu = ShowMenu()
+                For Each demo In New (Entry As PictureBox, Form As Form, StepButton As Button, Waiting As Integer)() {
+                        (menu.PictureBox3, forms.insert_sort, forms.insert_sort.Button2, 4),
+                        (menu.PictureBox2, forms.selection_sort, forms.selection_sort.Button2, 10)}
+                    Click(demo.Entry)
+                    Do
+                        demo.StepButton.PerformClick()
+                    Loop Until Field(Of Integer)(demo.Form, "count") = demo.Waiting
+                    Dim clicked = False
+                    Using New Watcher(Sub()
+                                          If Not clicked Then clicked = True : demo.StepButton.PerformClick()
+                                      End Sub)
+                        demo.StepButton.PerformClick()
+                    End Using
+                    Assert.True(clicked)
+                    Assert.Equal(demo.Waiting + 1, Field(Of Integer)(demo.Form, "count"))
+                Next
+            End Sub)
+    End Sub
 End Class
