@@ -609,13 +609,13 @@ line2:
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' Makes a running insert() abandon its pass. The reset below then starts both modes from
-        ' the beginning.
+        ' the beginning. A running insert() has Button2 off and enables both at line2 once it has
+        ' stopped; until then a click on either would start inside it.
         flg = 1
         Hsyoki()
         nakasyoki()
         syoki()
-        Button1.Enabled = True
-        Button2.Enabled = True
+        Button1.Enabled = Button2.Enabled
         ' Sends the step handler back to its first case, which reloads the numbers.
         count = 0
     End Sub

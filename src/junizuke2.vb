@@ -590,8 +590,8 @@ next2:
         flg = 1
         count = 0
         syoki()
-        Button1.Enabled = True
-        Button3.Enabled = True
+        ' A running a() has Button3 off and enables both at next2 once it has stopped.
+        Button1.Enabled = Button3.Enabled
 
     End Sub
 

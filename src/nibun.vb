@@ -900,8 +900,8 @@ PUTA:
         count = 0
         Call syoki()
 
-        Button1.Enabled = True
-        Button2.Enabled = True
+        ' A running c() has Button2 off and enables both at PUTA once it has stopped.
+        Button1.Enabled = Button2.Enabled
 
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click

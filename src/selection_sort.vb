@@ -635,8 +635,8 @@ Syuryo:
         flg = 1
         ' Sends step mode back to case 0, which resets the loop indexes.
         count = 0
-        Button1.Enabled = True
-        Button2.Enabled = True
+        ' A running selection() has Button2 off and enables both at Syuryo once it has stopped.
+        Button1.Enabled = Button2.Enabled
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

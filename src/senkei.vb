@@ -603,8 +603,8 @@ Owari:
         ' beginning.
         flg = 1
         Call syoki()
-        Button1.Enabled = True
-        Button3.Enabled = True
+        ' A running d() has Button3 off and enables both at Owari once it has stopped.
+        Button1.Enabled = Button3.Enabled
         count = 0
     End Sub
 

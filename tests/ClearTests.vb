@@ -53,4 +53,36 @@ Public Class ClearTests
                 Assert.Equal("2,4,5,3,1", Row(Field(Of Label())(ranking, "Jun"), 25, 5))
             End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Clear, pressed while a run waits, must keep Start and Step off until that run has stopped:
+    ''' a click on either would otherwise start a second run inside the first.
+    ''' </summary>
+    <Fact>
+    Public Sub ClearDuringARunKeepsStartAndStepOffUntilItStops()
+        Run(Sub()
+                Dim forms = My.MyProject.Forms
+                Dim menu = ShowMenu()
+                For Each demo In New (Entry As PictureBox, Start As Button, StepButton As Button, Clear As Button)() {
+                        (menu.PictureBox3, forms.insert_sort.Button1, forms.insert_sort.Button2, forms.insert_sort.Button4),
+                        (menu.PictureBox2, forms.selection_sort.Button1, forms.selection_sort.Button2, forms.selection_sort.Button6),
+                        (menu.PictureBox4, forms.senkei.Button1, forms.senkei.Button3, forms.senkei.Button4),
+                        (menu.PictureBox5, forms.nibun.Button1, forms.nibun.Button2, forms.nibun.Button4),
+                        (menu.PictureBox7, forms.junizuke2.Button1, forms.junizuke2.Button3, forms.junizuke2.Button4)}
+                    Click(demo.Entry)
+                    Dim ticks = 0
+                    Dim afterClear As String = Nothing
+                    ' The first tick answers the start message; by the third the run is waiting.
+                    Using New Watcher(Sub()
+                                          ticks += 1
+                                          If ticks = 3 Then demo.Clear.PerformClick()
+                                          If ticks = 4 Then afterClear = $"{demo.Start.Enabled} {demo.StepButton.Enabled}"
+                                      End Sub)
+                        demo.Start.PerformClick()
+                    End Using
+                    Assert.Equal($"{demo.Start.FindForm().Name}: False False, then True True",
+                                 $"{demo.Start.FindForm().Name}: {afterClear}, then {demo.Start.Enabled} {demo.StepButton.Enabled}")
+                Next
+            End Sub)
+    End Sub
 End Class
