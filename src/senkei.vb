@@ -362,7 +362,8 @@ Public Class senkei
                 YN(x + 1).BackColor = Color.Lime
                 Call Wait(500)
 
-                flg = 1
+                ' 2 marks a match, so that the checks for a stop request (1) let it through.
+                flg = 2
                 flow(3).Image = My.Resources.線形分岐1_1
                 flow(4).Image = My.Resources.線形処理2_2
 
@@ -386,11 +387,11 @@ Public Class senkei
             Call Wait(500)
 
             flow(5).Image = My.Resources.線形ループ終
-            ' A match or a stop request leaves the loop here for Owari.
+            ' A stop request leaves the loop here for Owari.
             If flg = 1 Then
                 GoTo Owari
             End If
-            If flg = 1 Then
+            If flg = 2 Then
                 flow(2).Image = My.Resources.線形ループ2
                 Call Wait(500)
                 flow(2).Image = My.Resources.線形ループ1
@@ -409,11 +410,11 @@ Public Class senkei
         End While
 
 
-        If flg = 1 Then
+        If flg = 2 Then
             flow(5).Image = My.Resources.線形ループ2終
             Call Wait(500)
 
-        ElseIf x > 7 Then
+        ElseIf x > 6 Then
             flow(5).Image = My.Resources.線形ループ2終
             Call Wait(500)
 
@@ -437,8 +438,8 @@ Public Class senkei
         Call Wait(500)
         flow(8).Image = My.Resources.おわり1
 
-' Both a match and a stop request reach here with flg = 1. syoki then clears the table and flg
-' goes back to 0 for the next run.
+' A stop request reaches here with flg = 1. syoki then clears the table and flg goes back to 0
+' for the next run. A match (flg = 2) keeps its table, and the next run sets flg to 0.
 Owari:
         Button1.Enabled = True
         Button3.Enabled = True

@@ -9,6 +9,11 @@ Public Class SearchTests
                 ' SenRetu is 3,5,1,4,6,7,2: 1 stands at Retu(2), shown on row 3.
                 Assert.Equal("No,No,Yes,,,,,", Row(Field(Of Label())(demo, "YN"), 1, 8))
                 Assert.Equal("2", Field(Of Label())(demo, "Xcell")(3).Text)
+                ' The automatic run ends with the same rows on screen.
+                Using New Watcher()
+                    demo.Button1.PerformClick()
+                End Using
+                Assert.Equal("No,No,Yes,,,,,", Row(Field(Of Label())(demo, "YN"), 1, 8))
             End Sub)
     End Sub
 
