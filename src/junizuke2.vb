@@ -296,7 +296,6 @@ Public Class junizuke2
             Wait(500)
             flow(4).Image = My.Resources.初期値1_2
             If flg = 1 Then
-                flg = 0
                 GoTo next2
             End If
         Next
