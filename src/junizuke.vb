@@ -62,6 +62,7 @@ Public Class junizuke
         StTen.Size = New System.Drawing.Size(55, 40)
         StTen.Location = New Point(750, 30)
         Me.Controls.Add(StTen)
+        Me.ResumeLayout(False)
 
         ReDim Soe(4)
         Me.SuspendLayout()

@@ -77,6 +77,7 @@ Public Class junizuke2
         StTen.Size = New System.Drawing.Size(55, 40)
         StTen.Location = New System.Drawing.Point(750, 25)
         Me.Controls.Add(StTen)
+        Me.ResumeLayout(False)
 
         'TEN
         ReDim Ten(4)

@@ -356,6 +356,7 @@ Public Class nibun
         NoData.Location = New Point(1150, 520)
         NoData.BorderStyle = BorderStyle.FixedSingle
         NoData.TextAlign = ContentAlignment.MiddleCenter
+        Me.ResumeLayout(False)
 
         ' Same two-row layout for the branch test Retu(M) < Su, at y 500.
         Ret1 = New Label(1) {}
