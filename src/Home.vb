@@ -7,7 +7,7 @@ Public Class Home
     Public JuniRen(4) As Integer
     Public SenRetu(6) As Integer
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Home_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Ren holds each of 1 to 10 exactly once, in mixed order.
         Ren(0) = 2
         Ren(1) = 4
