@@ -46,7 +46,7 @@ Public Class junizuke2
         For i = 0 To flow.Length - 2
             flow(i) = New PictureBox
             flow(i).SizeMode = PictureBoxSizeMode.StretchImage
-            flow(i).Font = New System.Drawing.Font("MS UI Gothic", 16, FontStyle.Bold Or FontStyle.Italic Or System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            flow(i).Font = New System.Drawing.Font("MS UI Gothic", 16, FontStyle.Bold Or FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             flow(i).Size = New System.Drawing.Size(160, 65)
             ' Boxes are stacked 85 pixels apart; flow(11) sits at y = 85 × 11 + 15 = 950.
             flow(i).Location = New System.Drawing.Point(360, 85 * i + 15)
@@ -84,7 +84,7 @@ Public Class junizuke2
         Me.SuspendLayout()
         For i = 0 To Ten.Length - 1
             Ten(i) = New Label
-            Ten(i).Font = New System.Drawing.Font("MS UI Gothic", 18, FontStyle.Bold Or FontStyle.Italic Or System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Ten(i).Font = New System.Drawing.Font("MS UI Gothic", 18, FontStyle.Bold Or FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Ten(i).Size = New System.Drawing.Size(40, 40)
             Ten(i).Text = ""
             Ten(i).BorderStyle = BorderStyle.Fixed3D
@@ -99,7 +99,7 @@ Public Class junizuke2
         Me.SuspendLayout()
         For i = 0 To Soe.Length - 1
             Soe(i) = New Label
-            Soe(i).Font = New System.Drawing.Font("MS UI Gothic", 14, FontStyle.Bold Or FontStyle.Italic Or System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Soe(i).Font = New System.Drawing.Font("MS UI Gothic", 14, FontStyle.Bold Or FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Soe(i).Text = "(" & i & ")"
             Soe(i).AutoSize = True
             Soe(i).Location = New System.Drawing.Point(810 + i * 50, 3)
@@ -131,7 +131,7 @@ Public Class junizuke2
         Me.SuspendLayout()
         For i = 0 To Jun.Length - 1
             Jun(i) = New Label
-            Jun(i).Font = New System.Drawing.Font("MS UI Gothic", 18, FontStyle.Bold Or FontStyle.Italic Or System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Jun(i).Font = New System.Drawing.Font("MS UI Gothic", 18, FontStyle.Bold Or FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Jun(i).Size = New System.Drawing.Size(40, 40)
             Jun(i).Text = ""
             Jun(i).BorderStyle = BorderStyle.Fixed3D
@@ -160,7 +160,7 @@ Public Class junizuke2
             Else
                 Xcell(i).Text = ""
             End If
-            Xcell(i).Font = New System.Drawing.Font("MS UI Gothic", 16, FontStyle.Bold Or FontStyle.Italic Or System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Xcell(i).Font = New System.Drawing.Font("MS UI Gothic", 16, FontStyle.Bold Or FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Xcell(i).Size = New System.Drawing.Size(30, 30)
             Xcell(i).Location = New System.Drawing.Point(1260, 25 + i * 38)
             Xcell(i).BorderStyle = BorderStyle.Fixed3D
@@ -179,7 +179,7 @@ Public Class junizuke2
             Else
                 Ycell(i).Text = ""
             End If
-            Ycell(i).Font = New System.Drawing.Font("MS UI Gothic", 16, FontStyle.Bold Or FontStyle.Italic Or System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Ycell(i).Font = New System.Drawing.Font("MS UI Gothic", 16, FontStyle.Bold Or FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Ycell(i).Size = New System.Drawing.Size(30, 30)
             Ycell(i).Location = New System.Drawing.Point(1330, 25 + i * 38)
             Ycell(i).BorderStyle = BorderStyle.Fixed3D
