@@ -280,7 +280,7 @@ Public Class junizuke2
         flow(1).Image = My.Resources.準備1_2
         For work = 0 To 4
             Hten(work) = Home.JuniRen(work)
-            Ten(work).Text = CStr(Hten(work))
+            Ten(work).Text = Hten(work)
         Next
         Wait(500)
         flow(1).Image = My.Resources.準備1_1
@@ -288,7 +288,7 @@ Public Class junizuke2
             flow(2).Image = My.Resources.初期値2_1
             Wait(500)
             HJun(work) = 1
-            Jun(work).Text = CStr(HJun(work))
+            Jun(work).Text = HJun(work)
             flow(2).Image = My.Resources.初期値1_1
             flow(3).Image = My.Resources.順位2_2
             Wait(500)
@@ -311,17 +311,17 @@ Public Class junizuke2
             ' writes row 1 (Jun(5) to Jun(9)) and row 0 keeps the initial ranks.
             Xx += 5
             flow(5).Image = My.Resources.新順位ループ1_2
-            Xcell(Yy).Text = CStr(x)
+            Xcell(Yy).Text = x
             Wait(500)
             ' Copies all current ranks into the new row before the pass, so each Jun row is a
             ' snapshot taken at the start of pass x; only Jun(x + Xx) changes during the pass.
             For work = 0 To 4
-                Jun(work + Xx).Text = CStr(HJun(work))
+                Jun(work + Xx).Text = HJun(work)
             Next
             For y = 0 To 4
                 flow(5).Image = My.Resources.新順位ループ1_1
                 flow(6).Image = My.Resources.新順位ループ２_2
-                Ycell(Yy).Text = CStr(y)
+                Ycell(Yy).Text = y
                 Wait(500)
                 flow(6).Image = My.Resources.新順位ループ２_1
                 flow(7).Image = My.Resources.順位分岐2
@@ -332,29 +332,29 @@ Public Class junizuke2
                     Waku1.BackColor = Color.Lime
                     YN.BackColor = Color.Lime
                     YN.Text = "Yes"
-                    RetuSu1.Text = CStr(x)
-                    RetuSu2.Text = CStr(y)
-                    Yoso1.Text = CStr(Hten(x))
-                    Yoso2.Text = CStr(Hten(y))
+                    RetuSu1.Text = x
+                    RetuSu2.Text = y
+                    Yoso1.Text = Hten(x)
+                    Yoso2.Text = Hten(y)
                 Else
                     Waku1.BackColor = Color.Red
                     YN.BackColor = Color.Red
                     YN.Text = "No"
-                    RetuSu1.Text = CStr(x)
-                    RetuSu2.Text = CStr(y)
-                    Yoso1.Text = CStr(Hten(x))
-                    Yoso2.Text = CStr(Hten(y))
+                    RetuSu1.Text = x
+                    RetuSu2.Text = y
+                    Yoso1.Text = Hten(x)
+                    Yoso2.Text = Hten(y)
                 End If
                 Wait(500)
                 flow(7).Image = My.Resources.順位分岐1
                 If Hten(x) > Hten(y) Then
                     HJun(x) += 1
-                    Jun(x + Xx).Text = CStr(HJun(x))
+                    Jun(x + Xx).Text = HJun(x)
                     flow(8).Image = My.Resources.順位3_2
                     Wait(500)
                     flow(8).Image = My.Resources.順位3_1
                 Else
-                    Jun(x + Xx).Text = CStr(HJun(x))
+                    Jun(x + Xx).Text = HJun(x)
                 End If
                 flow(9).Image = My.Resources.ループ3_2
                 Wait(500)
@@ -432,7 +432,7 @@ next2:
                 flow(1).Image = My.Resources.準備1_2
                 For work = 0 To 4
                     Hten(work) = Home.JuniRen(work)
-                    Ten(work).Text = CStr(Hten(work))
+                    Ten(work).Text = Hten(work)
                 Next
                 count += 1
             Case 3
@@ -453,7 +453,7 @@ next2:
                 flow(2).Image = My.Resources.初期値1_1
                 flow(3).Image = My.Resources.順位2_2
                 HJun(Xx) = 1
-                Jun(Xx).Text = CStr(1)
+                Jun(Xx).Text = 1
                 count += 1
             Case 5
                 flow(3).Image = My.Resources.順位2_1
@@ -478,9 +478,9 @@ next2:
                     count = 14
                 Else
                     For work = 0 To 4
-                        Jun(work + Xx).Text = CStr(HJun(work))
+                        Jun(work + Xx).Text = HJun(work)
                     Next
-                    Xcell(Yy).Text = CStr(x)
+                    Xcell(Yy).Text = x
                     count += 1
 
                 End If
@@ -491,16 +491,16 @@ next2:
                 If y > 4 Then
                     count = 12
                 Else
-                    Ycell(Yy).Text = CStr(y)
+                    Ycell(Yy).Text = y
                     count += 1
                 End If
             Case 9
                 flow(6).Image = My.Resources.新順位ループ２_1
                 flow(7).Image = My.Resources.順位分岐2
-                RetuSu1.Text = CStr(x)
-                RetuSu2.Text = CStr(y)
-                Yoso1.Text = CStr(Hten(x))
-                Yoso2.Text = CStr(Hten(y))
+                RetuSu1.Text = x
+                RetuSu2.Text = y
+                Yoso1.Text = Hten(x)
+                Yoso2.Text = Hten(y)
                 If Hten(x) > Hten(y) Then
                     Waku1.BackColor = Color.Lime
                     YN.Text = "Yes"
@@ -518,7 +518,7 @@ next2:
                 flow(8).Image = My.Resources.順位3_2
                 HJun(x) += 1
 
-                Jun(x + Xx).Text = CStr(HJun(x))
+                Jun(x + Xx).Text = HJun(x)
                 count += 1
             Case 11
                 flow(7).Image = My.Resources.順位分岐1
