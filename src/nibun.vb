@@ -99,7 +99,6 @@ Public Class nibun
         flow(10).Location = New Point(570, 615)
 
 
-        StRetu = New Label
         Me.SuspendLayout() '一時停止するために使う
         StRetu = New Label()
         StRetu.Font = New System.Drawing.Font("MS UI Gothic", 16.0!, (FontStyle.Bold Or FontStyle.Italic), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -347,7 +346,6 @@ Public Class nibun
         Me.Controls.AddRange(YN)
         Me.ResumeLayout(False)
 
-        NoData = New Label()
         Me.SuspendLayout()
         NoData = New Label()
         NoData.Text = ""

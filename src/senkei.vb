@@ -59,7 +59,6 @@ Public Class senkei
         flow(9).Location = New Point(620, 375)
 
         '添字ラベル１
-        StRetu = New Label
         Me.SuspendLayout()
         StRetu = New Label
         StRetu.Font = New Font("MS UI Gothic", 16, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point, CType(128, Byte))
@@ -197,7 +196,6 @@ Public Class senkei
         Me.ResumeLayout(False)
         'データなし
 
-        NoData = New Label
         Me.SuspendLayout()
         NoData = New Label
         NoData.Text = ""
