@@ -188,9 +188,6 @@ Public Class junizuke2
         Me.Controls.AddRange(Ycell)
         Me.ResumeLayout(False)
 
-        'X,Yのカウント用
-        Dim Ywork As Integer = 0
-
         '枠組み
         Vblackline = New Label
         Vblackline.BackColor = Color.Black

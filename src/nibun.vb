@@ -721,11 +721,10 @@ PUTA:
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         '処理ボタン１階ずつ
-        Dim sw = count
         ' Step states are 0 reset, 1 start box, 2 Ka = 0, 3 Jo = 6, 4 first M, 5 loop test, 6
         ' branch test, 7 or 8 move Ka or Jo, 9 new M, 10 loop end back to 5, then 11 to 13 end box
         ' and back to 0. Each click runs one state and sets the next.
-        Select Case sw
+        Select Case count
             Case 0
                 ' Must run before any state writes Kacell1(Yy). It sets Yy to 1, and Yy starts at
                 ' 0, which is the caption row. Su is read only here, so edits to the text box in
