@@ -238,7 +238,7 @@ Partial Class junizuke2
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
-        Me.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "junizuke2"
         Me.Text = "順位付け①"

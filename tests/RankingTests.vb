@@ -52,6 +52,7 @@ Public Class RankingTests
                 StepToTheEnd(demo, demo.Button3)
                 Assert.Equal("20,40,50,30,10", Row(Field(Of Label())(demo, "Ten"), 0, 5))
                 Assert.Equal(Ranks, Row(Field(Of Label())(demo, "Jun"), 25, 5))
+                Assert.NotEqual(demo.BackColor.ToArgb(), Field(Of Label())(demo, "Jun")(25).ForeColor.ToArgb())
                 Assert.True(demo.Button1.Enabled)
             End Sub)
     End Sub
